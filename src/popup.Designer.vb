@@ -117,6 +117,7 @@ Partial Class popup
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "popup"
         Me.Opacity = 0.0R
+        Me.ShowInTaskbar = False
         Me.Text = "popup"
         Me.Panel2.ResumeLayout(False)
         Me.FlowLayoutPanel2.ResumeLayout(False)

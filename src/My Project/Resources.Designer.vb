@@ -1,0 +1,24 @@
+Namespace My.Resources
+
+    'Strongly typed access to My Project/Resources.resx.
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("RSS_Reader.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property kare_haber() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("kare_haber"), System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
