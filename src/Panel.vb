@@ -3,10 +3,10 @@ Imports Microsoft.Win32
 
 Public Class Panel
     ''' <summary>
-    ''' Values under this Run key start the program at Windows logon; it is opened writable so the
-    ''' menu item can add and delete the value.
+    ''' Values under this Run key start the program at Windows logon. It is opened read-only, which any
+    ''' user may do; the menu item opens it writable to add and delete the value.
     ''' </summary>
-    Dim regKey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+    Dim regKey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
     Const KeyName As String = "BrinoDor Takip Programı"
     Dim KeyValue As String = System.Windows.Forms.Application.ExecutablePath.ToString
     Dim startup As Boolean = False
@@ -36,6 +36,13 @@ Public Class Panel
     End Sub
 
     Private Sub ProgramıBaşlangıcaEkleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProgramıBaşlangıcaEkleToolStripMenuItem.Click
+        Try
+            regKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+        Catch ex As Exception
+            ' Only an administrator may write under HKEY_LOCAL_MACHINE.
+            MsgBox(ex.Message, vbOKOnly Or vbCritical, "İşlem Başarısız")
+            Return
+        End Try
         If startup = False Then
             regKey.SetValue(KeyName, KeyValue, RegistryValueKind.String)
             MsgBox("Program Başlangıca Eklendi", vbOKOnly Or vbInformation, "İşlem Başarılı")
