@@ -6,7 +6,8 @@ Public Class Panel
     ''' Values under this Run key start the program at Windows logon. It is opened read-only, which any
     ''' user may do; the menu item opens it writable to add and delete the value.
     ''' </summary>
-    Dim regKey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+    Const RunKey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
+    Dim regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(RunKey)
     Const KeyName As String = "BrinoDor Takip Programı"
     Dim KeyValue As String = System.Windows.Forms.Application.ExecutablePath.ToString
     Dim startup As Boolean = False
@@ -37,7 +38,7 @@ Public Class Panel
 
     Private Sub ProgramıBaşlangıcaEkleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProgramıBaşlangıcaEkleToolStripMenuItem.Click
         Try
-            regKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+            regKey = Registry.LocalMachine.OpenSubKey(RunKey, True)
         Catch ex As Exception
             ' Only an administrator may write under HKEY_LOCAL_MACHINE.
             MsgBox(ex.Message, vbOKOnly Or vbCritical, "İşlem Başarısız")
