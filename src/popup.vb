@@ -46,7 +46,7 @@ Public Class popup
         End If
     End Sub
 
-    Private Sub Panel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel3.Click
         Dim adres As Uri = Nothing
         ' Only absolute http or https links are opened; any other link makes the click do nothing.
         If Uri.TryCreate(Form1.link, UriKind.Absolute, adres) AndAlso _
