@@ -9,7 +9,7 @@ Public Class Panel
     Const RunKey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
     Dim regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(RunKey)
     Const KeyName As String = "BrinoDor Takip Programı"
-    Dim KeyValue As String = System.Windows.Forms.Application.ExecutablePath.ToString
+    Dim KeyValue As String = System.Windows.Forms.Application.ExecutablePath
     Dim startup As Boolean = False
 
     Private Sub Panel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
